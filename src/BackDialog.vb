@@ -1,0 +1,3 @@
+Imports Microsoft.Win32
+Public Class BackDialog
+End Class
