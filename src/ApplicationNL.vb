@@ -75,7 +75,7 @@ donewithit:
         Dim currentversion As String
         Dim updatecheck As String
         ' Create a request for the URL.		
-        Dim request As HttpWebRequest = WebRequest.Create("https://updates.example/versioninf.txt")
+        Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "versioninf.txt")
         ' Get the response.
         Dim response As HttpWebResponse = request.GetResponse()
         ' Get the stream containing content returned by the server.
@@ -208,8 +208,8 @@ donewithit:
         ' Interval is 500 ms, so each wall-clock second gets about two ticks and the matching
         ' second is not skipped.
         If Timer1.Interval = 500 Then
-            ' The date is compared as a full Date value, time of day included, against Today.
-            If DateTimePicker1.Value = Today And NumericUpDown2.Value = Hour(Now) And NumericUpDown3.Value = Minute(Now) And NumericUpDown4.Value = Second(Now) Then
+            ' Only the picker's date is compared with Today; the time comes from the three fields.
+            If DateTimePicker1.Value.Date = Today And NumericUpDown2.Value = Hour(Now) And NumericUpDown3.Value = Minute(Now) And NumericUpDown4.Value = Second(Now) Then
                 NotifyIcon1.Visible = True
                 NotifyIcon1.BalloonTipText = RichTextBox1.Text
                 NotifyIcon1.BalloonTipTitle = TextBox1.Text
@@ -267,7 +267,7 @@ donewithit:
         Dim updatecheck As String
         Dim updateinfo As String
         ' Create a request for the URL.		
-        Dim request As HttpWebRequest = WebRequest.Create("https://updates.example/versioninf.txt")
+        Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "versioninf.txt")
         ' Get the response.
         Dim response As HttpWebResponse = request.GetResponse()
         ' Get the stream containing content returned by the server.
@@ -276,7 +276,7 @@ donewithit:
         Dim sr As StreamReader = New StreamReader(dataStream)
         '# update informatie
         ' Create a request for the URL.		
-        Dim request2 As HttpWebRequest = WebRequest.Create("https://updates.example/updatelink.txt")
+        Dim request2 As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "updatelink.txt")
         ' Get the response.
         Dim response2 As HttpWebResponse = request2.GetResponse()
         ' Get the stream containing content returned by the server.
@@ -346,7 +346,7 @@ donewithit:
 
     Private Sub NotifyIcon2_MouseDoubleClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon2.MouseDoubleClick
         ' The file is expected to hold a single download link as its whole content.
-        Dim request2 As HttpWebRequest = WebRequest.Create("https://updates.example/updatelink.txt")
+        Dim request2 As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "updatelink.txt")
         ' Get the response.
         Dim response2 As HttpWebResponse = request2.GetResponse()
         ' Get the stream containing content returned by the server.
@@ -365,7 +365,7 @@ donewithit:
     End Sub
 
     Private Sub UpdateNuToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles UpdateNuToolStripMenuItem1.Click
-        Dim request2 As HttpWebRequest = WebRequest.Create("https://updates.example/updatelink.txt")
+        Dim request2 As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "updatelink.txt")
         ' Get the response.
         Dim response2 As HttpWebResponse = request2.GetResponse()
         ' Get the stream containing content returned by the server.

@@ -44,7 +44,7 @@ Public Class Loader
                     End If
                     Dim data As String
                     Dim wc As New System.Net.WebClient
-                    data = wc.DownloadString("http://www.reminder-license.example/apps/validation/v1-api/phcheck.php?BPCode=" & lcv2 & "&BEName=" & BEna)
+                    data = wc.DownloadString(My.Settings.LicenseServer & "phcheck.php?BPCode=" & lcv2 & "&BEName=" & BEna)
                     If data.Contains("AlveNor") And data.Contains(BEna) Then
                         My.Computer.Registry.CurrentUser.CreateSubKey("Software\AlveNor")
                         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "validation", "complete")

@@ -1,0 +1,382 @@
+Imports System.Net
+Imports System.IO
+Public Class Application
+
+    ''' <summary>
+    ''' True lets one close go through and is then reset; False turns every close into hiding to the
+    ''' tray.
+    ''' </summary>
+    Friend FormRestart As Boolean = False
+
+    Private Sub Application_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim theme As String
+        Dim Parameters() As String = My.Application.CommandLineArgs.ToArray
+
+        For index As Integer = 0 To Parameters.Count - 1
+            ' "-tray" starts hidden, "-minimize" starts minimized; both may be given.
+            If Parameters(index) = "-tray" Then Me.Hide()
+            If Parameters(index) = "-minimize" Then Me.WindowState = FormWindowState.Minimized
+        Next
+
+        'Registry validation
+        Dim validateresult As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "validation", Nothing)
+        Dim validateresult2 As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WCheck", "validation", Nothing)
+        Dim validateresult3 As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\WR-ch", "validation", Nothing)
+
+        ' A missing value reads back as Nothing, which never equals "complete", so all three keys
+        ' must hold that exact text.
+        If validateresult = "complete" And validateresult2 = "complete" And validateresult3 = "complete" Then
+            GoTo donewithit
+        Else : MsgBox("Did you install the program without buying it? That is not nice. Buy the program to use it.", MsgBoxStyle.Critical, "AlveNor")
+            ' Close goes through FormClosing, which cancels it and hides the form unless
+            ' FormRestart is True.
+            If MsgBox("Did you install the program without buying it? That is not nice. Buy the program to use it.", MsgBoxStyle.Critical, "AlveNor") = MsgBoxResult.Ok Then Me.Close()
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\AlveNor")
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "FirstSetup", "notfinished")
+        End If
+donewithit:
+        ' A missing or unknown theme name leaves the designer's background and white text in
+        ' place.
+        theme = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "background", Nothing)
+        If theme = "sunriseisland" Then
+            Me.BackgroundImage = My.Resources.wallpaper_949015
+        End If
+        ' The designer sets these labels and group boxes to white, which would be hard to read on
+        ' the plain control colour.
+        If theme = "graycolor" Then
+            Me.BackgroundImage = Nothing
+            Me.BackColor = SystemColors.Control
+            Me.Label1.ForeColor = Color.Black
+            Me.GroupBox1.ForeColor = Color.Black
+            Me.GroupBox2.ForeColor = Color.Black
+            Me.GroupBox3.ForeColor = Color.Black
+            Me.GroupBox4.ForeColor = Color.Black
+            Me.GroupBox5.ForeColor = Color.Black
+            Me.Label14.ForeColor = Color.Black
+            Me.Label13.ForeColor = Color.Black
+            Me.Label15.ForeColor = Color.Black
+            Me.Label12.ForeColor = Color.Black
+            Me.Label11.ForeColor = Color.Black
+            Me.Label16.ForeColor = Color.Black
+        End If
+        If theme = "skyblue" Then
+            Me.BackgroundImage = Nothing
+            Me.BackColor = Color.DeepSkyBlue
+        End If
+        If theme = "citybynight" Then
+            Me.BackgroundImage = My.Resources.wallpaper_851024
+            Me.Label17.ForeColor = Color.White
+        End If
+        If theme = "snowmountains" Then
+            Me.BackgroundImage = My.Resources.wallpaper_948933
+        End If
+
+        'Checking for updates.
+        Dim currentversion As String
+        Dim updatecheck As String
+        ' Create a request for the URL.		
+        Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "versioninf.txt")
+        ' Get the response.
+        Dim response As HttpWebResponse = request.GetResponse()
+        ' Get the stream containing content returned by the server.
+        Dim dataStream As Stream = response.GetResponseStream()
+        ' Open the stream using a StreamReader for easy access.
+        Dim sr As StreamReader = New StreamReader(dataStream)
+        ' Read the content.
+        updatecheck = sr.ReadToEnd()
+        currentversion = Me.ProductVersion
+        If updatecheck.Contains(currentversion) Then
+        Else
+
+            NotifyIcon2.BalloonTipTitle = "New version available!"
+            NotifyIcon2.BalloonTipText = "A new version of AlveNor is available." & vbNewLine & "Click this message to start the update."
+            NotifyIcon2.BalloonTipIcon = ToolTipIcon.Warning
+            NotifyIcon2.Visible = True
+            ' The balloon asks to stay up for 10,000 ms (10 seconds).
+            NotifyIcon2.ShowBalloonTip(10000)
+            ' Swaps the menu entries so the user sees "Update now!" in place of the check item.
+            CheckForUpdatesToolStripMenuItem1.Visible = False
+            UpdateNuToolStripMenuItem1.Visible = True
+           
+        End If
+
+        Dim Tymitz As Date = Hour(Now) & ":" & Minute(Now) & ":" & Second(Now)
+        Tymitz = Tymitz.ToLongTimeString
+        Dim textreminder As String
+        textreminder = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTitle", Nothing)
+        TextBox1.Text = textreminder
+        Dim calendarreminder As String
+        calendarreminder = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationDate", Nothing)
+        ' Registry text is converted to Date with the current culture, so it must be in the format
+        ' Button1 wrote.
+        DateTimePicker1.Value = calendarreminder
+        Dim numHour As String
+        numHour = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTimeHour", Nothing)
+        ' Stored values must lie within the control ranges (hour 0-23, minutes and seconds 0-59,
+        ' pop time at least 5000), or setting Value throws ArgumentOutOfRangeException.
+        NumericUpDown2.Value = numHour
+        Dim numMins As String
+        numMins = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTimeMinutes", Nothing)
+        NumericUpDown3.Value = numMins
+        Dim numSecs As String
+        numSecs = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTimeSeconds", Nothing)
+        NumericUpDown4.Value = numSecs
+        Dim reminderNotif As String
+        reminderNotif = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationMessage", Nothing)
+        RichTextBox1.Text = reminderNotif
+        Dim reminderTime As String
+        reminderTime = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationPopTime", Nothing)
+        NumericUpDown1.Value = reminderTime
+
+        If DateTimePicker1.Value = Now And NumericUpDown2.Value = Hour(Now) And NumericUpDown3.Value = Minute(Now) And NumericUpDown4.Value = Second(Now) Then
+            NotifyIcon1.Visible = True
+            NotifyIcon1.BalloonTipText = RichTextBox1.Text
+            NotifyIcon1.BalloonTipTitle = TextBox1.Text
+            NotifyIcon1.ShowBalloonTip(NumericUpDown1.Value)
+
+        End If
+        Timer1.Start()
+    End Sub
+
+  
+    ''' <summary>
+    ''' Closing the window only hides it and leaves the tray icon and timer running; the Exit menu
+    ''' item is the way to end the program.
+    ''' </summary>
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If Not FormRestart Then
+            e.Cancel = True
+            Me.Hide()
+            NotifyIcon1.BalloonTipTitle = "AlveNor"
+            NotifyIcon1.BalloonTipText = "Program closed to the background."
+            NotifyIcon1.ShowBalloonTip(5000)
+        Else : FormRestart = False
+        End If
+    End Sub
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        NotifyIcon1.BalloonTipText = RichTextBox1.Text
+        NotifyIcon1.BalloonTipTitle = TextBox1.Text
+        NotifyIcon1.Visible = True
+        ' ShowBalloonTip takes an Integer, so the Decimal is narrowed; a value above 2,147,483,647
+        ' makes that conversion throw OverflowException.
+        NotifyIcon1.ShowBalloonTip(NumericUpDown1.Value)
+
+    End Sub
+
+    Private Sub HideToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HideToolStripMenuItem.Click
+        NotifyIcon1.Visible = False
+    End Sub
+
+    Private Sub AboutToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
+        About.Show()
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        ' CreateSubKey opens the key if it already exists, so saving again keeps the other values
+        ' under it.
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\AlveNor")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTitle", TextBox1.Text)
+        ' A Date or Decimal is not a string or integer, so SetValue stores its text form as a
+        ' string value; it is read back as text at load.
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationDate", DateTimePicker1.Value)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTimeHour", NumericUpDown2.Value)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTimeMinutes", NumericUpDown3.Value)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTimeSeconds", NumericUpDown4.Value)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationMessage", RichTextBox1.Text)
+        ' Pop time is stored in milliseconds, as shown in the Label11 help text.
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationPopTime", NumericUpDown1.Value)
+        Timer1.Start()
+        NotifyIcon1.Visible = True
+        MsgBox("Your event: " & TextBox1.Text & vbNewLine & "Scheduled on: " & DateTimePicker1.Value & " at " & NumericUpDown2.Value & ":" & NumericUpDown3.Value & ":" & NumericUpDown4.Value, MsgBoxStyle.OkOnly)
+    End Sub
+
+
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        Dim Tymitz As Date = Hour(Now) & ":" & Minute(Now) & ":" & Second(Now)
+        Tymitz = Tymitz.ToLongTimeString
+        NumericUpDown2.Value = Hour(Now)
+        NumericUpDown3.Value = Minute(Now)
+        NumericUpDown4.Value = Second(Now)
+    End Sub
+
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+        ' Today has midnight as its time of day.
+        DateTimePicker1.Value = Today
+    End Sub
+
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
+        ' Interval is 500 ms, so each wall-clock second gets about two ticks and the matching
+        ' second is not skipped.
+        If Timer1.Interval = 500 Then
+            ' Only the picker's date is compared with Today; the time comes from the three fields.
+            If DateTimePicker1.Value.Date = Today And NumericUpDown2.Value = Hour(Now) And NumericUpDown3.Value = Minute(Now) And NumericUpDown4.Value = Second(Now) Then
+                NotifyIcon1.Visible = True
+                NotifyIcon1.BalloonTipText = RichTextBox1.Text
+                NotifyIcon1.BalloonTipTitle = TextBox1.Text
+                NotifyIcon1.ShowBalloonTip(NumericUpDown1.Value)
+                ' Stopping here keeps the second tick in the same matching second from showing the
+                ' balloon again; Button1 starts the timer for the next event.
+                Timer1.Stop()
+            Else
+                Timer1.Start()
+            End If
+        End If
+
+    End Sub
+
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
+        Dim max14dy As Date = Now
+        ' Now.AddDays keeps the current time of day, e.g. 10:42 today becomes 10:42 fourteen days
+        ' on.
+        Dim nr14 As Date = max14dy.AddDays(14)
+        DateTimePicker1.Value = nr14
+    End Sub
+
+    Private Sub Label13_Click(sender As System.Object, e As System.EventArgs) Handles Label13.Click
+        MsgBox("Your event is on this date." & vbNewLine & "When the selected day is today and the time is now, the notification window will tell you that your event is starting." & vbNewLine & "The buttons that add 14 days and 30 days set the date to today + 14 or 30 days.", MsgBoxStyle.Information, "AlveNor")
+    End Sub
+
+    Private Sub Label14_Click(sender As System.Object, e As System.EventArgs) Handles Label14.Click
+        MsgBox("This is the name of your event. It will be displayed as the title, in bold letters, in the notification window.", MsgBoxStyle.Information, "AlveNor")
+    End Sub
+
+    Private Sub Label15_Click(sender As System.Object, e As System.EventArgs) Handles Label15.Click
+        MsgBox("This is the time of your event." & vbNewLine & "When the selected day is today and the time is now, the notification window will tell you that your event is starting." & vbNewLine & "The first field is for the hour (24h), the second field is for the minutes of the event (0-59 min) and the last field is for the seconds (0-59 seconds).", MsgBoxStyle.Information, "AlveNor")
+    End Sub
+
+    Private Sub Label12_Click(sender As System.Object, e As System.EventArgs) Handles Label12.Click
+        MsgBox("This is the message you will see as a warning in the notification message.", MsgBoxStyle.Information, "AlveNor")
+    End Sub
+
+    Private Sub Label11_Click(sender As System.Object, e As System.EventArgs) Handles Label11.Click
+        MsgBox("This is the time in milliseconds for which the notification message will be displayed. Once that number of milliseconds has passed, the message will disappear." & vbNewLine & "The minimum number of milliseconds is 5,000 (5 seconds).", MsgBoxStyle.Information, "AlveNor")
+    End Sub
+
+    Private Sub Label16_Click(sender As System.Object, e As System.EventArgs) Handles Label16.Click
+        MsgBox("The test button shows you the title and the message that will be displayed, for the number of milliseconds you chose." & vbNewLine & "The minimum number of milliseconds is 5,000 (5 seconds).", MsgBoxStyle.Information, "AlveNor")
+    End Sub
+
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
+        Dim max30dy As Date = Now
+        Dim nr30 As Date = max30dy.AddDays(30)
+        DateTimePicker1.Value = nr30
+    End Sub
+
+    Private Sub CheckForUpdatesToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem1.Click
+        Dim currentversion As String
+        Dim updatecheck As String
+        Dim updateinfo As String
+        ' Create a request for the URL.		
+        Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "versioninf.txt")
+        ' Get the response.
+        Dim response As HttpWebResponse = request.GetResponse()
+        ' Get the stream containing content returned by the server.
+        Dim dataStream As Stream = response.GetResponseStream()
+        ' Open the stream using a StreamReader for easy access.
+        Dim sr As StreamReader = New StreamReader(dataStream)
+        '# update informatie
+        ' Create a request for the URL.		
+        Dim request2 As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "updatelink.txt")
+        ' Get the response.
+        Dim response2 As HttpWebResponse = request2.GetResponse()
+        ' Get the stream containing content returned by the server.
+        Dim dataStream2 As Stream = response2.GetResponseStream()
+        ' Open the stream using a StreamReader for easy access.
+        Dim sr2 As StreamReader = New StreamReader(dataStream2)
+
+        ' Read the content.
+        updatecheck = sr.ReadToEnd()
+        currentversion = Me.ProductVersion
+        updateinfo = sr2.ReadToEnd()
+        ' Same substring test as at startup: the current version anywhere in the file counts as up
+        ' to date.
+        If updatecheck.Contains(currentversion) Then
+            MsgBox("You have the latest version!")
+        Else : MsgBox("An update is available. We will download it for you." & vbNewLine & "Your internet browser will open and the file will be downloaded. After that you can install the update yourself.")
+            Dim updateuri As Uri = Nothing
+            ' Only an absolute http or https link is opened; any other text in the file, such as a
+            ' path or another scheme, is ignored.
+            If Uri.TryCreate(updateinfo, UriKind.Absolute, updateuri) AndAlso (updateuri.Scheme = Uri.UriSchemeHttp OrElse updateuri.Scheme = Uri.UriSchemeHttps) Then
+                Process.Start(updateinfo)
+            End If
+
+        End If
+    End Sub
+
+    Private Sub NumericUpDown5_ValueChanged(sender As System.Object, e As System.EventArgs) Handles NumericUpDown5.ValueChanged
+        Button7.Text = NumericUpDown5.Value & " days"
+        ' The string "1" is converted for the Decimal comparison; only a value of exactly one gets
+        ' the singular label.
+        If NumericUpDown5.Value = "1" Then
+            Button7.Text = "1 day"
+        End If
+    End Sub
+
+    Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
+        Dim entery As Date = Now
+        ' NumericUpDown5 limits this to 1-365 days, and the current time of day is kept.
+        Dim newdate As Date = entery.AddDays(NumericUpDown5.Value)
+        DateTimePicker1.Value = newdate
+    End Sub
+
+    Private Sub OpenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        ' Show brings back a form hidden by FormClosing or the "-tray" argument.
+        Me.MaximizeBox = True
+        Me.Show()
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        ' Every process named AlveNor is asked about in turn, this one included, and Kill ends it
+        ' without running FormClosing.
+        Dim processitems As Process() = Process.GetProcessesByName("AlveNor")
+        For Each proc In processitems
+            Dim yesno As MsgBoxResult
+            yesno = MsgBox("Are you sure you want to close AlveNor?" & vbNewLine & vbNewLine & "We cannot remind you when AlveNor is closed.", MsgBoxStyle.YesNo, "AlveNor")
+            If yesno = vbYes Then
+                proc.Kill()
+            End If
+
+        Next
+    End Sub
+
+    Private Sub NotifyIcon1_MouseDoubleClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
+        Me.MaximizeBox = True
+        Me.Show()
+    End Sub
+
+    Private Sub NotifyIcon2_MouseDoubleClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon2.MouseDoubleClick
+        ' The file is expected to hold a single download link as its whole content.
+        Dim request2 As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "updatelink.txt")
+        ' Get the response.
+        Dim response2 As HttpWebResponse = request2.GetResponse()
+        ' Get the stream containing content returned by the server.
+        Dim dataStream2 As Stream = response2.GetResponseStream()
+        ' Open the stream using a StreamReader for easy access.
+        Dim sr2 As StreamReader = New StreamReader(dataStream2)
+        Dim updateinfo As String
+        updateinfo = sr2.ReadToEnd()
+        Dim updateuri As Uri = Nothing
+        If Uri.TryCreate(updateinfo, UriKind.Absolute, updateuri) AndAlso (updateuri.Scheme = Uri.UriSchemeHttp OrElse updateuri.Scheme = Uri.UriSchemeHttps) Then
+            Process.Start(updateinfo)
+        End If
+    End Sub
+    Private Sub InstellingenToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles InstellingenToolStripMenuItem1.Click
+        Settings.Show()
+    End Sub
+
+    Private Sub UpdateNuToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles UpdateNuToolStripMenuItem1.Click
+        Dim request2 As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "updatelink.txt")
+        ' Get the response.
+        Dim response2 As HttpWebResponse = request2.GetResponse()
+        ' Get the stream containing content returned by the server.
+        Dim dataStream2 As Stream = response2.GetResponseStream()
+        ' Open the stream using a StreamReader for easy access.
+        Dim sr2 As StreamReader = New StreamReader(dataStream2)
+        Dim updateinfo As String
+        updateinfo = sr2.ReadToEnd()
+        Dim updateuri As Uri = Nothing
+        If Uri.TryCreate(updateinfo, UriKind.Absolute, updateuri) AndAlso (updateuri.Scheme = Uri.UriSchemeHttp OrElse updateuri.Scheme = Uri.UriSchemeHttps) Then
+            Process.Start(updateinfo)
+        End If
+    End Sub
+End Class

@@ -1,0 +1,28 @@
+Public Class Settings
+
+    Private Sub Settings_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' A missing or unknown background selects the first theme.
+        ComboBox1.SelectedIndex = Math.Max(0, Array.IndexOf(BackDialog.Themes, My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "background", Nothing)))
+        ComboBox2.SelectedIndex = 1
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        BackDialog.Preview(BackDialog.Themes(ComboBox1.SelectedIndex))
+    End Sub
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\AlveNor")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "background", BackDialog.Themes(ComboBox1.SelectedIndex))
+        If ComboBox2.SelectedIndex = 1 Then
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "lang", "en")
+        Else
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "lang", "nl")
+        End If
+        ' FormRestart lets this close go through instead of hiding to the tray; Langswitch then
+        ' opens the main window anew for the stored language, and its Load sets the background.
+        Application.FormRestart = True
+        Application.Close()
+        Langswitch.Show()
+        Me.Close()
+    End Sub
+End Class
