@@ -14,7 +14,7 @@ Public Class ApplicationNL
 
         For index As Integer = 0 To Parameters.Count - 1
             ' "-tray" starts hidden, "-minimize" starts minimized; both may be given.
-            If Parameters(index) = "-tray" Then Me.Hide()
+            If Parameters(index) = "-tray" Then Me.BeginInvoke(New MethodInvoker(AddressOf Hide))
             If Parameters(index) = "-minimize" Then Me.WindowState = FormWindowState.Minimized
         Next
 
@@ -29,8 +29,8 @@ Public Class ApplicationNL
             GoTo donewithit
         Else : MsgBox("Heb je het programma geïnstalleerd zonder het te kopen? Dat is niet aardig. Koop het programma om het te gebruiken.", MsgBoxStyle.Critical, "AlveNor")
             ' Close goes through FormClosing, which cancels it and hides the form unless
-            ' FormRestart is True.
-            If MsgBox("Heb je het programma geïnstalleerd zonder het te kopen? Dat is niet aardig. Koop het programma om het te gebruiken.", MsgBoxStyle.Critical, "AlveNor") = MsgBoxResult.Ok Then Me.Close()
+            ' FormRestart is True; it waits until Load is over, as Show undoes a Hide during Load.
+            If MsgBox("Heb je het programma geïnstalleerd zonder het te kopen? Dat is niet aardig. Koop het programma om het te gebruiken.", MsgBoxStyle.Critical, "AlveNor") = MsgBoxResult.Ok Then Me.BeginInvoke(New MethodInvoker(AddressOf Close))
             My.Computer.Registry.CurrentUser.CreateSubKey("Software\AlveNor")
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "FirstSetup", "notfinished")
         End If

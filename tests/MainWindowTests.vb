@@ -7,10 +7,13 @@ Public Class MainWindowTests
     Sub ValidationMissingFromOneKeyWarnsAndAsksForSetupAgain(lang As String, warning As String)
         Fresh()
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\WR-ch", "validation", "")
-        Dim texts = Answer(Sub() Open(lang))
+        Dim window As Form = Nothing
+        Dim texts = Answer(Sub() window = Open(lang))
         Assert.Equal(2, texts.Count)
         Assert.StartsWith(warning, texts(1))
         Assert.Equal("notfinished", Stored("FirstSetup"))
+        Pump(1000, Function() Not window.Visible)
+        Assert.False(window.Visible)
     End Sub
 
     <Theory, InlineData("nl"), InlineData("en")>
