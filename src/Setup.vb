@@ -1,4 +1,3 @@
-Imports Microsoft.Win32
 Public Class Setup
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
