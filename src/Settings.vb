@@ -13,11 +13,7 @@ Public Class Settings
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         My.Computer.Registry.CurrentUser.CreateSubKey("Software\AlveNor")
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "background", BackDialog.Themes(ComboBox1.SelectedIndex))
-        If ComboBox2.SelectedIndex = 1 Then
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "lang", "en")
-        Else
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "lang", "nl")
-        End If
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "lang", If(ComboBox2.SelectedIndex = 1, "en", "nl"))
         ' FormRestart lets this close go through instead of hiding to the tray; Langswitch then
         ' opens the main window anew for the stored language, and its Load sets the background.
         Application.FormRestart = True

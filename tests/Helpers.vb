@@ -5,8 +5,8 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' What the tests share: a fresh registry and a local update and licence server per test, a
-''' message pump, and answers for the program's message boxes.
+''' What the tests share: a fresh registry, one local update and licence server, a message
+''' pump, and answers for the program's message boxes.
 ''' </summary>
 Module Helpers
     Friend Const Key As String = "HKEY_CURRENT_USER\Software\AlveNor"
@@ -67,8 +67,8 @@ Module Helpers
         Loop
     End Sub
 
-    ''' <summary>Runs the action, answering each message box it shows; returns their texts.</summary>
-    Function Answer(ByVal action As Action, Optional ByVal reply As DialogResult = DialogResult.OK) As List(Of String)
+    ''' <summary>Runs the action, answering OK to each message box it shows; returns their texts.</summary>
+    Function Answer(ByVal action As Action) As List(Of String)
         Dim texts As New List(Of String)
         Using closer As New System.Windows.Forms.Timer With {.Interval = 100}
             AddHandler closer.Tick,
@@ -76,7 +76,7 @@ Module Helpers
                     For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
                         If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                             texts.Add(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                            f.DialogResult = reply
+                            f.DialogResult = DialogResult.OK
                         End If
                     Next
                 End Sub
