@@ -53,6 +53,9 @@ Public Class Loader
                         My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\WR-ch")
                         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\WR-ch", "validation", "complete")
                     Else
+                        'No window may open while the messages are up
+                        Me.SplashScreenTimer.Stop()
+                        Me.Nextform.Stop()
                         MsgBox("License validation failed. Please contact us via Item Support at www.reminder-support.example" & vbNewLine & "Licentie validatie mislukt. Neem a.u.b contact met ons op via Item Support op www.reminder-support.example", MsgBoxStyle.Critical, "AlveNor")
                         Dim l As MsgBoxResult = MsgBox("License validation failed. Please contact us via Item Support at www.reminder-support.example" & vbNewLine & "Licentie validatie mislukt. Neem a.u.b contact met ons op via Item Support op www.reminder-support.example", MsgBoxStyle.Critical, "AlveNor")
                         If l = MsgBoxResult.Ok Then

@@ -67,10 +67,10 @@ Module Helpers
         Loop
     End Sub
 
-    ''' <summary>Runs the action, answering OK to each message box it shows; returns their texts.</summary>
-    Function Answer(ByVal action As Action) As List(Of String)
+    ''' <summary>Runs the action, answering OK to each message box it shows after wait milliseconds; returns their texts.</summary>
+    Function Answer(ByVal action As Action, Optional ByVal wait As Integer = 100) As List(Of String)
         Dim texts As New List(Of String)
-        Using closer As New System.Windows.Forms.Timer With {.Interval = 100}
+        Using closer As New System.Windows.Forms.Timer With {.Interval = wait}
             AddHandler closer.Tick,
                 Sub()
                     For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()

@@ -19,6 +19,8 @@ Public Class StartTests
     <Fact>
     Sub RefusedLicenceRecheckShowsTheFailureAndEnds()
         Fresh(licensed:=False)
+        My.Computer.Registry.SetValue(Key, "FirstSetup", "finished")
+        My.Computer.Registry.SetValue(Key, "lang", "en")
         My.Computer.Registry.SetValue(Key, "lcv", "1")
         My.Computer.Registry.SetValue(Key, "lc", "ABC-123")
         My.Computer.Registry.SetValue(Key, "lu", "jan")
@@ -26,12 +28,15 @@ Public Class StartTests
             My.Computer.Registry.SetValue(place, "ld", Today.ToString())
         Next
         Dim splash As New AlveNor.Loader
-        Dim texts = Answer(Sub() splash.Show())
+        ' Each message is answered only after the splash's own wait has passed.
+        Dim texts = Answer(Sub() splash.Show(), 7000)
         Assert.Equal(2, texts.Count)
         Assert.StartsWith("License validation failed", texts(1))
         Assert.Contains("/phcheck.php?BPCode=ABC-123&BEName=jan", Asked)
         Pump(500, Function() splash.IsDisposed)
         Assert.True(splash.IsDisposed)
+        Assert.Null(MainWindow("en"))
+        Assert.Null(OpenForm(GetType(AlveNor.Setup)))
         Assert.Null(Stored("validation"))
     End Sub
 
