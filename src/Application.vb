@@ -74,6 +74,8 @@ donewithit:
         'Checking for updates.
         Dim currentversion As String
         Dim updatecheck As String
+        ' An unreachable update server skips the check, so the rest of Load still runs.
+        Try
         ' Create a request for the URL.		
         Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "versioninf.txt")
         ' Get the response.
@@ -84,6 +86,7 @@ donewithit:
         Dim sr As StreamReader = New StreamReader(dataStream)
         ' Read the content.
         updatecheck = sr.ReadToEnd()
+        response.Close()
         currentversion = Me.ProductVersion
         If updatecheck.Contains(currentversion) Then
         Else
@@ -99,6 +102,8 @@ donewithit:
             UpdateNuToolStripMenuItem1.Visible = True
            
         End If
+        Catch ex As WebException
+        End Try
 
         Dim Tymitz As Date = Hour(Now) & ":" & Minute(Now) & ":" & Second(Now)
         Tymitz = Tymitz.ToLongTimeString
@@ -106,9 +111,9 @@ donewithit:
         textreminder = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTitle", Nothing)
         TextBox1.Text = textreminder
         Dim calendarreminder As String
-        calendarreminder = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationDate", Nothing)
+        calendarreminder = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationDate", DateTimePicker1.Value)
         ' Registry text is converted to Date with the current culture, so it must be in the format
-        ' Button1 wrote.
+        ' Button1 wrote; a missing value keeps the picker's own date.
         DateTimePicker1.Value = calendarreminder
         Dim numHour As String
         numHour = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTimeHour", Nothing)
@@ -125,10 +130,10 @@ donewithit:
         reminderNotif = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationMessage", Nothing)
         RichTextBox1.Text = reminderNotif
         Dim reminderTime As String
-        reminderTime = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationPopTime", Nothing)
+        reminderTime = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationPopTime", NumericUpDown1.Value)
         NumericUpDown1.Value = reminderTime
 
-        If DateTimePicker1.Value = Now And NumericUpDown2.Value = Hour(Now) And NumericUpDown3.Value = Minute(Now) And NumericUpDown4.Value = Second(Now) Then
+        If DateTimePicker1.Value.Date = Today And NumericUpDown2.Value = Hour(Now) And NumericUpDown3.Value = Minute(Now) And NumericUpDown4.Value = Second(Now) Then
             NotifyIcon1.Visible = True
             NotifyIcon1.BalloonTipText = RichTextBox1.Text
             NotifyIcon1.BalloonTipTitle = TextBox1.Text
@@ -266,6 +271,8 @@ donewithit:
         Dim currentversion As String
         Dim updatecheck As String
         Dim updateinfo As String
+        ' An unreachable update server ends the check without a message.
+        Try
         ' Create a request for the URL.		
         Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "versioninf.txt")
         ' Get the response.
@@ -288,6 +295,8 @@ donewithit:
         updatecheck = sr.ReadToEnd()
         currentversion = Me.ProductVersion
         updateinfo = sr2.ReadToEnd()
+        response.Close()
+        response2.Close()
         ' Same substring test as at startup: the current version anywhere in the file counts as up
         ' to date.
         If updatecheck.Contains(currentversion) Then
@@ -301,6 +310,8 @@ donewithit:
             End If
 
         End If
+        Catch ex As WebException
+        End Try
     End Sub
 
     Private Sub NumericUpDown5_ValueChanged(sender As System.Object, e As System.EventArgs) Handles NumericUpDown5.ValueChanged
@@ -346,6 +357,8 @@ donewithit:
 
     Private Sub NotifyIcon2_MouseDoubleClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon2.MouseDoubleClick
         ' The file is expected to hold a single download link as its whole content.
+        ' An unreachable update server opens nothing.
+        Try
         Dim request2 As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "updatelink.txt")
         ' Get the response.
         Dim response2 As HttpWebResponse = request2.GetResponse()
@@ -355,16 +368,21 @@ donewithit:
         Dim sr2 As StreamReader = New StreamReader(dataStream2)
         Dim updateinfo As String
         updateinfo = sr2.ReadToEnd()
+        response2.Close()
         Dim updateuri As Uri = Nothing
         If Uri.TryCreate(updateinfo, UriKind.Absolute, updateuri) AndAlso (updateuri.Scheme = Uri.UriSchemeHttp OrElse updateuri.Scheme = Uri.UriSchemeHttps) Then
             Process.Start(updateinfo)
         End If
+        Catch ex As WebException
+        End Try
     End Sub
     Private Sub InstellingenToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles InstellingenToolStripMenuItem1.Click
         Settings.Show()
     End Sub
 
     Private Sub UpdateNuToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles UpdateNuToolStripMenuItem1.Click
+        ' An unreachable update server opens nothing.
+        Try
         Dim request2 As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer & "updatelink.txt")
         ' Get the response.
         Dim response2 As HttpWebResponse = request2.GetResponse()
@@ -374,9 +392,12 @@ donewithit:
         Dim sr2 As StreamReader = New StreamReader(dataStream2)
         Dim updateinfo As String
         updateinfo = sr2.ReadToEnd()
+        response2.Close()
         Dim updateuri As Uri = Nothing
         If Uri.TryCreate(updateinfo, UriKind.Absolute, updateuri) AndAlso (updateuri.Scheme = Uri.UriSchemeHttp OrElse updateuri.Scheme = Uri.UriSchemeHttps) Then
             Process.Start(updateinfo)
         End If
+        Catch ex As WebException
+        End Try
     End Sub
 End Class

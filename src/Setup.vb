@@ -5,8 +5,7 @@ Public Class Setup
         If RadioButton2.Checked Then lang = "en"
         My.Computer.Registry.CurrentUser.CreateSubKey("Software\AlveNor")
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "lang", lang)
-        ' The main window's Load reads the stored reminder and throws without it, so a first setup
-        ' stores the window's own starting values, dated today.
+        ' A first setup stores the main window's own starting values as the reminder, dated today.
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTitle", Nothing) Is Nothing Then
             If lang = "nl" Then
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTitle", "Notificatie titel")

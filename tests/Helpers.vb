@@ -58,6 +58,17 @@ Module Helpers
         Loop
     End Sub
 
+    ''' <summary>Runs the action with the update server pointed at a closed port on this machine.</summary>
+    Sub WithoutUpdateServer(ByVal action As Action)
+        Dim server As String = AlveNor.My.Settings("UpdateServer")
+        AlveNor.My.Settings("UpdateServer") = "http://127.0.0.1:1/"
+        Try
+            action()
+        Finally
+            AlveNor.My.Settings("UpdateServer") = server
+        End Try
+    End Sub
+
     ''' <summary>Keeps the message loop running for the given time, or until done says so.</summary>
     Sub Pump(ByVal milliseconds As Integer, Optional ByVal done As Func(Of Boolean) = Nothing)
         Dim stopAt As Date = Now.AddMilliseconds(milliseconds)

@@ -39,6 +39,11 @@ Public Class MainWindowTests
         Asked.Clear()
         Record.Exception(Sub() Part(window, "UpdateNuToolStripMenuItem1").PerformClick())
         Assert.Equal({"/updatelink.txt"}, Asked)
+        ' An unreachable update server skips the check, and the stored reminder still loads.
+        window.Dispose()
+        My.Computer.Registry.SetValue(Key, "NotificationTitle", "Tandarts")
+        WithoutUpdateServer(Sub() window = Open(lang))
+        Assert.Equal("Tandarts", Part(window, "TextBox1").Text)
     End Sub
 
     <Theory, InlineData("nl", "U heeft de nieuwste versie!", "Er is een update beschikbaar."), InlineData("en", "You have the latest version!", "An update is available.")>
@@ -52,12 +57,22 @@ Public Class MainWindowTests
         Versions = "2.0.0.0"
         Link = "setup.exe"
         Assert.StartsWith(update, Answer(Sub() check.PerformClick()).Single())
+        ' An unreachable update server ends the check without a message.
+        WithoutUpdateServer(Sub() Assert.Empty(Answer(Sub() check.PerformClick())))
     End Sub
 
     <Theory, InlineData("en", "nl", "Your event: Tandarts"), InlineData("nl", "en", "Uw evenement: Tandarts")>
     Sub ReminderSavedInOneWindowLoadsInTheOther(lang As String, other As String, confirmation As String)
         Fresh()
-        Dim window = Open(lang)
+        ' Before any reminder is stored, the window keeps its own date and pop time and reads on
+        ' to the message, which is empty.
+        My.Computer.Registry.SetValue(Key, "lang", lang)
+        AlveNor.My.MyProject.Forms.Langswitch.Show()
+        Dim window = MainWindow(lang)
+        Assert.Equal({New Date(2013, 11, 10), 5000D}, {Part(window, "DateTimePicker1").Value, Part(window, "NumericUpDown1").Value})
+        Assert.Equal("", Part(window, "RichTextBox1").Text)
+        window.Dispose()
+        window = Open(lang)
         Part(window, "TextBox1").Text = "Tandarts"
         Part(window, "DateTimePicker1").Value = Today.AddDays(3)
         Part(window, "NumericUpDown2").Value = 9
