@@ -105,8 +105,6 @@ donewithit:
         Catch ex As WebException
         End Try
 
-        Dim Tymitz As Date = Hour(Now) & ":" & Minute(Now) & ":" & Second(Now)
-        Tymitz = Tymitz.ToLongTimeString
         Dim textreminder As String
         textreminder = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AlveNor", "NotificationTitle", Nothing)
         TextBox1.Text = textreminder
@@ -148,7 +146,7 @@ donewithit:
     ''' Closing the window only hides it and leaves the tray icon and timer running; the Exit menu
     ''' item is the way to end the program.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Application_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Not FormRestart Then
             e.Cancel = True
             Me.Hide()
@@ -197,8 +195,6 @@ donewithit:
 
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
-        Dim Tymitz As Date = Hour(Now) & ":" & Minute(Now) & ":" & Second(Now)
-        Tymitz = Tymitz.ToLongTimeString
         NumericUpDown2.Value = Hour(Now)
         NumericUpDown3.Value = Minute(Now)
         NumericUpDown4.Value = Second(Now)
@@ -230,11 +226,9 @@ donewithit:
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
-        Dim max14dy As Date = Now
         ' Now.AddDays keeps the current time of day, e.g. 10:42 today becomes 10:42 fourteen days
         ' on.
-        Dim nr14 As Date = max14dy.AddDays(14)
-        DateTimePicker1.Value = nr14
+        DateTimePicker1.Value = Now.AddDays(14)
     End Sub
 
     Private Sub Label13_Click(sender As System.Object, e As System.EventArgs) Handles Label13.Click
@@ -262,9 +256,7 @@ donewithit:
     End Sub
 
     Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
-        Dim max30dy As Date = Now
-        Dim nr30 As Date = max30dy.AddDays(30)
-        DateTimePicker1.Value = nr30
+        DateTimePicker1.Value = Now.AddDays(30)
     End Sub
 
     Private Sub CheckForUpdatesToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem1.Click
@@ -316,18 +308,15 @@ donewithit:
 
     Private Sub NumericUpDown5_ValueChanged(sender As System.Object, e As System.EventArgs) Handles NumericUpDown5.ValueChanged
         Button7.Text = NumericUpDown5.Value & " days"
-        ' The string "1" is converted for the Decimal comparison; only a value of exactly one gets
-        ' the singular label.
-        If NumericUpDown5.Value = "1" Then
+        ' Only a value of exactly one gets the singular label.
+        If NumericUpDown5.Value = 1 Then
             Button7.Text = "1 day"
         End If
     End Sub
 
     Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
-        Dim entery As Date = Now
         ' NumericUpDown5 limits this to 1-365 days, and the current time of day is kept.
-        Dim newdate As Date = entery.AddDays(NumericUpDown5.Value)
-        DateTimePicker1.Value = newdate
+        DateTimePicker1.Value = Now.AddDays(NumericUpDown5.Value)
     End Sub
 
     Private Sub OpenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OpenToolStripMenuItem.Click
