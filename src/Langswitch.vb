@@ -1,4 +1,3 @@
-Imports Microsoft.Win32
 Public Class Langswitch
 
     Private Sub Langswitch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -1,10 +1,3 @@
-Imports Microsoft.Win32
-Imports AlveNor.ApplicationNL
-Imports AlveNor.Application
-Imports Microsoft.VisualBasic.FileIO.FileSystem
-Imports System.Net
-Imports AlveNor.Setup
-
 Public Class Loader
     Private Sub Loader_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
