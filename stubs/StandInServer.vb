@@ -27,8 +27,6 @@ Module StandInServer
                 context.Response.StatusCode = 404
                 body = "not found"
             End If
-            ' Sent without a length, so chunked: Mono's client frees the connection once such an
-            ' answer is read to its end, and the program reads its answers without closing them.
             Dim bytes() As Byte = Encoding.UTF8.GetBytes(body)
             context.Response.OutputStream.Write(bytes, 0, bytes.Length)
             context.Response.Close()
